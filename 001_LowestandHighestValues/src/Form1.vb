@@ -11,6 +11,7 @@ Public Class Form1
     End Sub
 
     Private Sub cmd_Display_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Display.Click
+        TextBox1.Clear()
         Dim Array1Double() As Single
         Dim lowest As Single
         Dim i As Integer
