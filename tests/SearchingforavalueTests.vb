@@ -36,4 +36,10 @@ Public Class SearchingforavalueTests
         Assert.Equal("", Search("50"))
         Assert.Equal(1, messages)
     End Sub
+
+    <Fact>
+    Public Sub SearchWithoutANumberLeavesTheBoxEmpty()
+        Assert.Equal("", Search("abc"))
+        Assert.Equal(0, messages)
+    End Sub
 End Class

@@ -29,8 +29,8 @@ Public Class Form1
 
         'Program
         TextBox1.Clear() 'Clear the textbox contents
-        ' Cancel or non-numeric text cannot convert to Single and throws.
-        user_search = InputBox("Enter the value of grade to be searched", "Grade Search Box") 'Input
+        ' Cancel or non-numeric text gives no grade, so nothing is searched.
+        If Not Single.TryParse(InputBox("Enter the value of grade to be searched", "Grade Search Box"), user_search) Then Exit Sub 'Input
 
         'Create table
         TextBox1.AppendText("Grade" + vbTab + "Element Number" + vbCrLf)
